@@ -121,12 +121,8 @@ Public Class StandInServer
 
     Private Shared Function Fault(ByVal reason As String) As Byte()
         Dim text As String = "<?xml version=""1.0"" encoding=""utf-8""?><soap:Envelope xmlns:soap=""" & SoapNs & """><soap:Body><soap:Fault>" &
-            "<faultcode>soap:Server</faultcode><faultstring>" & SecurityElementEscape(reason) & "</faultstring><detail /></soap:Fault></soap:Body></soap:Envelope>"
+            "<faultcode>soap:Server</faultcode><faultstring>" & System.Security.SecurityElement.Escape(reason) & "</faultstring><detail /></soap:Fault></soap:Body></soap:Envelope>"
         Return New UTF8Encoding(False).GetBytes(text)
-    End Function
-
-    Private Shared Function SecurityElementEscape(ByVal text As String) As String
-        Return System.Security.SecurityElement.Escape(text)
     End Function
 
     ' The one rule: the response takes the request's values of the same names, status 200 and
