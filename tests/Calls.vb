@@ -79,6 +79,8 @@ Friend Module Calls
                 Assert.True(Equals(Convert.ChangeType(id, type), value), member.Name & " should be the id sent")
             ElseIf type Is GetType(String) OrElse Nullable.GetUnderlyingType(member.PropertyType) IsNot Nothing Then
                 Assert.True(value IsNot Nothing, member.Name & " should have arrived")
+            ElseIf type Is GetType(Byte()) Then
+                Assert.True(value IsNot Nothing AndAlso CType(value, Byte()).Length > 0, member.Name & " should have arrived non-empty")
             ElseIf depth = 1 AndAlso type.IsClass AndAlso Not type.IsArray AndAlso Not (type Is GetType(LongList) OrElse type Is GetType(StringList)) Then
                 Assert.True(value IsNot Nothing, member.Name & " should have arrived")
                 If type.GetProperty("array") Is Nothing Then

@@ -152,7 +152,8 @@ Public Class StandInServer
 
     ' Fills each property of a response or record: the request's value of the same name; for the
     ' list's name less its "s", this record's element; for another simple property, a value made
-    ' from its name and position; a record sequence or a record by the same rule, one level deep.
+    ' from its name and position (for bytes, the UTF-8 bytes of that text); a record sequence or a
+    ' record by the same rule, one level deep.
     Private Shared Function Fill(ByVal type As Type, ByVal request As Object, ByVal listName As String, ByVal elements As IList,
                                  ByVal element As Object, ByVal position As Integer, ByVal depth As Integer) As Object
         Dim record As Object = Activator.CreateInstance(type)
@@ -167,6 +168,8 @@ Public Class StandInServer
                 member.SetValue(record, Converted(element, target))
             ElseIf target Is GetType(String) Then
                 member.SetValue(record, member.Name & " " & position)
+            ElseIf target Is GetType(Byte()) Then
+                member.SetValue(record, Encoding.UTF8.GetBytes(member.Name & " " & position))
             ElseIf target Is GetType(Boolean) Then
                 member.SetValue(record, True)
             ElseIf IsSimple(target) Then
