@@ -762,9 +762,9 @@ Public Class AxleByIds2Record
     
     ''' <summary>
     ''' Visual Basic names are case-insensitive, so a member named wheelbases would clash with
-    ''' wheelBases; the leading underscore on _wheelbases keeps the two apart. With no
-    ''' ElementName given, the member name is also the element name matched in the message, so
-    ''' renaming either one changes which element it binds to.
+    ''' wheelBases; the leading underscore on _wheelbases keeps the two apart. wheelBases has no
+    ''' ElementName given, so its member name is also the element name matched in the message,
+    ''' and renaming it changes which element it binds to.
     ''' </summary>
     Private wheelBasesField As AxleWheelbasesRecordSeq
     
@@ -845,6 +845,7 @@ Public Class AxleByIds2Record
         End Set
     End Property
     
+    <System.Xml.Serialization.SoapElementAttribute("wheelbases")>  _
     Public Property _wheelbases() As Boolean
         Get
             Return Me._wheelbasesField
