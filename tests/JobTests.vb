@@ -83,6 +83,40 @@ Public Class JobTests
         AssertRoundTrip(fixture.NewService(), operation)
     End Sub
 
+    ' An axle record as the service sends it, with the plain wheelbases flag element, reads True.
+    <Fact>
+    Public Sub Job10_AxleRecordReadsTheWheelbasesFlag()
+        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim url As String = "http://localhost:" & CType(probe.LocalEndpoint, IPEndPoint).Port & "/TecdocToCat/"
+        probe.Stop()
+        Dim listener As New HttpListener()
+        listener.Prefixes.Add(url)
+        listener.Start()
+        Try
+            Dim answering As Threading.Tasks.Task = Threading.Tasks.Task.Run(
+                Sub()
+                    Dim context As HttpListenerContext = listener.GetContext()
+                    Dim answer As Byte() = Text.Encoding.UTF8.GetBytes(
+                        "<soap:Envelope xmlns:soap=""http://schemas.xmlsoap.org/soap/envelope/"" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns:soapenc=""http://schemas.xmlsoap.org/soap/encoding/"">" &
+                        "<soap:Body soap:encodingStyle=""http://schemas.xmlsoap.org/soap/encoding/""><ns1:getAxleByIds2Response xmlns:ns1=""http://webservice-cs.tecdoc.net/pegasus-2-0/services/TecdocToCat"">" &
+                        "<getAxleByIds2Return xsi:type=""ns2:AxleByIds2Response"" xmlns:ns2=""http://axlesselection.datatype.tocinterface.cat.tecdoc.net""><status xsi:type=""xsd:int"">200</status>" &
+                        "<data xsi:type=""ns2:AxleByIds2RecordSeq""><array soapenc:arrayType=""ns2:AxleByIds2Record[1]"" xsi:type=""soapenc:Array"">" &
+                        "<item xsi:type=""ns2:AxleByIds2Record""><axleId xsi:type=""xsd:long"">11</axleId><wheelbases xsi:type=""xsd:boolean"">true</wheelbases></item>" &
+                        "</array></data></getAxleByIds2Return></ns1:getAxleByIds2Response></soap:Body></soap:Envelope>")
+                    context.Response.ContentType = "text/xml; charset=utf-8"
+                    context.Response.OutputStream.Write(answer, 0, answer.Length)
+                    context.Response.Close()
+                End Sub)
+            Dim service As New TecdocToCatService() With {.Url = url}
+            Dim record As AxleByIds2Record = service.getAxleByIds2(New AxleByIds2Request With {.wheelbases = True}).data.array(0)
+            Assert.Equal(11L, record.axleId)
+            Assert.True(record._wheelbases)
+        Finally
+            listener.Close()
+        End Try
+    End Sub
+
     <Theory>
     <InlineData("getMotorManufacturers2")> <InlineData("getMotorIdsByManuIdCriteria")> <InlineData("getMotorIdsByManuIdCriteria2")>
     <InlineData("getMotorsByCarTypeManuIdTerm")> <InlineData("getMotorsByCarTypeManuIdTerm2")> <InlineData("getEngineIdsByTecDocEngineNo")>
