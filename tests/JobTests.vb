@@ -94,7 +94,7 @@ Public Class JobTests
         listener.Prefixes.Add(url)
         listener.Start()
         Try
-            Dim answering As Threading.Tasks.Task = Threading.Tasks.Task.Run(
+            Tasks.Task.Run(
                 Sub()
                     Dim context As HttpListenerContext = listener.GetContext()
                     Dim answer As Byte() = Text.Encoding.UTF8.GetBytes(
